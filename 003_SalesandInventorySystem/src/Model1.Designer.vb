@@ -4,6 +4,14 @@ Imports System.Data.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
+<Assembly: EdmSchemaAttribute()>
+#Region "EDM Relationship Metadata"
+
+<Assembly: EdmRelationshipAttribute("SI_DBModel", "FK_BillInfo_Customer", "Customer", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Customer), "BillInfo", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(BillInfo), True)>
+<Assembly: EdmRelationshipAttribute("SI_DBModel", "FK_OrderInfo_Customer", "Customer", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Customer), "OrderInfo", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(OrderInfo), True)>
+
+#End Region
+
 Public Class SI_DBEntities
     Inherits ObjectContext
 
@@ -807,6 +815,850 @@ Public Class Customer
             End If
         End Set
     End Property
+
+#End Region
+End Class
+
+''' <summary>
+''' No Metadata Documentation available.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="SI_DBModel", Name:="InventoryCategory")> _
+<Serializable()> _
+<DataContractAttribute(IsReference:=True)> _
+Public Class InventoryCategory
+    Inherits EntityObject
+#Region "Factory Method"
+
+    ''' <summary>
+    ''' Create a new InventoryCategory object.
+    ''' </summary>
+    ''' <param name="categoryID">Initial value of the CategoryID property.</param>
+    Public Shared Function CreateInventoryCategory(ByVal categoryID As String) As InventoryCategory
+        Dim inventoryCategory As New InventoryCategory()
+        inventoryCategory.CategoryID = categoryID
+        Return inventoryCategory
+    End Function
+
+#End Region
+#Region "Primitive Properties"
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property CategoryID() As String
+        Get
+            Return _CategoryID
+        End Get
+        Set(ByVal value As String)
+            If (_CategoryID <> value) Then
+                ReportPropertyChanging("CategoryID")
+                _CategoryID = StructuralObject.SetValidValue(value, False)
+                ReportPropertyChanged("CategoryID")
+            End If
+        End Set
+    End Property
+    Private _CategoryID As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property CategoryName() As String
+        Get
+            Return _CategoryName
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("CategoryName")
+            _CategoryName = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("CategoryName")
+        End Set
+    End Property
+    Private _CategoryName As String
+
+#End Region
+End Class
+
+''' <summary>
+''' No Metadata Documentation available.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="SI_DBModel", Name:="OrderInfo")> _
+<Serializable()> _
+<DataContractAttribute(IsReference:=True)> _
+Public Class OrderInfo
+    Inherits EntityObject
+#Region "Factory Method"
+
+    ''' <summary>
+    ''' Create a new OrderInfo object.
+    ''' </summary>
+    ''' <param name="orderNo">Initial value of the OrderNo property.</param>
+    Public Shared Function CreateOrderInfo(ByVal orderNo As String) As OrderInfo
+        Dim orderInfo As New OrderInfo()
+        orderInfo.OrderNo = orderNo
+        Return orderInfo
+    End Function
+
+#End Region
+#Region "Primitive Properties"
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property OrderNo() As String
+        Get
+            Return _OrderNo
+        End Get
+        Set(ByVal value As String)
+            If (_OrderNo <> value) Then
+                ReportPropertyChanging("OrderNo")
+                _OrderNo = StructuralObject.SetValidValue(value, False)
+                ReportPropertyChanged("OrderNo")
+            End If
+        End Set
+    End Property
+    Private _OrderNo As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property OrderDate() As String
+        Get
+            Return _OrderDate
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("OrderDate")
+            _OrderDate = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("OrderDate")
+        End Set
+    End Property
+    Private _OrderDate As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property OrderStatus() As String
+        Get
+            Return _OrderStatus
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("OrderStatus")
+            _OrderStatus = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("OrderStatus")
+        End Set
+    End Property
+    Private _OrderStatus As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property CustomerNo() As String
+        Get
+            Return _CustomerNo
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("CustomerNo")
+            _CustomerNo = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("CustomerNo")
+        End Set
+    End Property
+    Private _CustomerNo As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property CustomerName() As String
+        Get
+            Return _CustomerName
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("CustomerName")
+            _CustomerName = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("CustomerName")
+        End Set
+    End Property
+    Private _CustomerName As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property SubTotal() As Global.System.Nullable(Of Integer)
+        Get
+            Return _SubTotal
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Integer))
+            ReportPropertyChanging("SubTotal")
+            _SubTotal = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("SubTotal")
+        End Set
+    End Property
+    Private _SubTotal As Global.System.Nullable(Of Integer)
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property TaxPercentage() As Global.System.Nullable(Of Double)
+        Get
+            Return _TaxPercentage
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Double))
+            ReportPropertyChanging("TaxPercentage")
+            _TaxPercentage = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("TaxPercentage")
+        End Set
+    End Property
+    Private _TaxPercentage As Global.System.Nullable(Of Double)
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property TaxAmount() As Global.System.Nullable(Of Integer)
+        Get
+            Return _TaxAmount
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Integer))
+            ReportPropertyChanging("TaxAmount")
+            _TaxAmount = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("TaxAmount")
+        End Set
+    End Property
+    Private _TaxAmount As Global.System.Nullable(Of Integer)
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property TotalAmount() As Global.System.Nullable(Of Integer)
+        Get
+            Return _TotalAmount
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Integer))
+            ReportPropertyChanging("TotalAmount")
+            _TotalAmount = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("TotalAmount")
+        End Set
+    End Property
+    Private _TotalAmount As Global.System.Nullable(Of Integer)
+
+#End Region
+#Region "Navigation Properties"
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <XmlIgnoreAttribute()> _
+    <SoapIgnoreAttribute()> _
+    <DataMemberAttribute()> _
+    <EdmRelationshipNavigationPropertyAttribute("SI_DBModel", "FK_OrderInfo_Customer", "Customer")> _
+    Public Property Customer() As Customer
+        Get
+            Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Customer)("SI_DBModel.FK_OrderInfo_Customer", "Customer").Value
+        End Get
+        Set(ByVal value As Customer)
+            CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Customer)("SI_DBModel.FK_OrderInfo_Customer", "Customer").Value = value
+        End Set
+    End Property
+
+    <BrowsableAttribute(False)> _
+    <DataMemberAttribute()> _
+    Public Property CustomerReference() As EntityReference(Of Customer)
+        Get
+            Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Customer)("SI_DBModel.FK_OrderInfo_Customer", "Customer")
+        End Get
+        Set(ByVal value As EntityReference(Of Customer))
+            If Not (value Is Nothing) Then
+                CType(Me, IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Customer)("SI_DBModel.FK_OrderInfo_Customer", "Customer", value)
+            End If
+        End Set
+    End Property
+
+#End Region
+End Class
+
+''' <summary>
+''' No Metadata Documentation available.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="SI_DBModel", Name:="Product")> _
+<Serializable()> _
+<DataContractAttribute(IsReference:=True)> _
+Public Class Product
+    Inherits EntityObject
+#Region "Factory Method"
+
+    ''' <summary>
+    ''' Create a new Product object.
+    ''' </summary>
+    ''' <param name="productCode">Initial value of the ProductCode property.</param>
+    Public Shared Function CreateProduct(ByVal productCode As String) As Product
+        Dim product As New Product()
+        product.ProductCode = productCode
+        Return product
+    End Function
+
+#End Region
+#Region "Primitive Properties"
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property ProductCode() As String
+        Get
+            Return _ProductCode
+        End Get
+        Set(ByVal value As String)
+            If (_ProductCode <> value) Then
+                ReportPropertyChanging("ProductCode")
+                _ProductCode = StructuralObject.SetValidValue(value, False)
+                ReportPropertyChanged("ProductCode")
+            End If
+        End Set
+    End Property
+    Private _ProductCode As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property ProductName() As String
+        Get
+            Return _ProductName
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("ProductName")
+            _ProductName = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("ProductName")
+        End Set
+    End Property
+    Private _ProductName As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property Category() As String
+        Get
+            Return _Category
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Category")
+            _Category = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("Category")
+        End Set
+    End Property
+    Private _Category As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property Weight() As String
+        Get
+            Return _Weight
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Weight")
+            _Weight = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("Weight")
+        End Set
+    End Property
+    Private _Weight As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property Price() As Global.System.Nullable(Of Double)
+        Get
+            Return _Price
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Double))
+            ReportPropertyChanging("Price")
+            _Price = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("Price")
+        End Set
+    End Property
+    Private _Price As Global.System.Nullable(Of Double)
+
+#End Region
+End Class
+
+''' <summary>
+''' No Metadata Documentation available.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="SI_DBModel", Name:="Registration")> _
+<Serializable()> _
+<DataContractAttribute(IsReference:=True)> _
+Public Class Registration
+    Inherits EntityObject
+#Region "Factory Method"
+
+    ''' <summary>
+    ''' Create a new Registration object.
+    ''' </summary>
+    ''' <param name="username">Initial value of the Username property.</param>
+    Public Shared Function CreateRegistration(ByVal username As String) As Registration
+        Dim registration As New Registration()
+        registration.Username = username
+        Return registration
+    End Function
+
+#End Region
+#Region "Primitive Properties"
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property Username() As String
+        Get
+            Return _Username
+        End Get
+        Set(ByVal value As String)
+            If (_Username <> value) Then
+                ReportPropertyChanging("Username")
+                _Username = StructuralObject.SetValidValue(value, False)
+                ReportPropertyChanged("Username")
+            End If
+        End Set
+    End Property
+    Private _Username As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property User_Password() As String
+        Get
+            Return _User_Password
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("User_Password")
+            _User_Password = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("User_Password")
+        End Set
+    End Property
+    Private _User_Password As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property Name() As String
+        Get
+            Return _Name
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Name")
+            _Name = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("Name")
+        End Set
+    End Property
+    Private _Name As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property ContactNo() As String
+        Get
+            Return _ContactNo
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("ContactNo")
+            _ContactNo = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("ContactNo")
+        End Set
+    End Property
+    Private _ContactNo As String
+
+#End Region
+End Class
+
+''' <summary>
+''' No Metadata Documentation available.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="SI_DBModel", Name:="Stock")> _
+<Serializable()> _
+<DataContractAttribute(IsReference:=True)> _
+Public Class Stock
+    Inherits EntityObject
+#Region "Factory Method"
+
+    ''' <summary>
+    ''' Create a new Stock object.
+    ''' </summary>
+    ''' <param name="stockID">Initial value of the StockID property.</param>
+    Public Shared Function CreateStock(ByVal stockID As String) As Stock
+        Dim stock As New Stock()
+        stock.StockID = stockID
+        Return stock
+    End Function
+
+#End Region
+#Region "Primitive Properties"
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property StockID() As String
+        Get
+            Return _StockID
+        End Get
+        Set(ByVal value As String)
+            If (_StockID <> value) Then
+                ReportPropertyChanging("StockID")
+                _StockID = StructuralObject.SetValidValue(value, False)
+                ReportPropertyChanged("StockID")
+            End If
+        End Set
+    End Property
+    Private _StockID As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property ProductCode() As String
+        Get
+            Return _ProductCode
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("ProductCode")
+            _ProductCode = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("ProductCode")
+        End Set
+    End Property
+    Private _ProductCode As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property ProductName() As String
+        Get
+            Return _ProductName
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("ProductName")
+            _ProductName = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("ProductName")
+        End Set
+    End Property
+    Private _ProductName As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property Category() As String
+        Get
+            Return _Category
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Category")
+            _Category = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("Category")
+        End Set
+    End Property
+    Private _Category As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property Weight() As String
+        Get
+            Return _Weight
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Weight")
+            _Weight = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("Weight")
+        End Set
+    End Property
+    Private _Weight As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property StockDate() As String
+        Get
+            Return _StockDate
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("StockDate")
+            _StockDate = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("StockDate")
+        End Set
+    End Property
+    Private _StockDate As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property Cartons() As Global.System.Nullable(Of Integer)
+        Get
+            Return _Cartons
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Integer))
+            ReportPropertyChanging("Cartons")
+            _Cartons = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("Cartons")
+        End Set
+    End Property
+    Private _Cartons As Global.System.Nullable(Of Integer)
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property Packets() As Global.System.Nullable(Of Integer)
+        Get
+            Return _Packets
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Integer))
+            ReportPropertyChanging("Packets")
+            _Packets = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("Packets")
+        End Set
+    End Property
+    Private _Packets As Global.System.Nullable(Of Integer)
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property TotalPackets() As Global.System.Nullable(Of Integer)
+        Get
+            Return _TotalPackets
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Integer))
+            ReportPropertyChanging("TotalPackets")
+            _TotalPackets = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("TotalPackets")
+        End Set
+    End Property
+    Private _TotalPackets As Global.System.Nullable(Of Integer)
+
+#End Region
+End Class
+
+''' <summary>
+''' No Metadata Documentation available.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="SI_DBModel", Name:="sysdiagram")> _
+<Serializable()> _
+<DataContractAttribute(IsReference:=True)> _
+Public Class sysdiagram
+    Inherits EntityObject
+#Region "Factory Method"
+
+    ''' <summary>
+    ''' Create a new sysdiagram object.
+    ''' </summary>
+    ''' <param name="name">Initial value of the name property.</param>
+    ''' <param name="principal_id">Initial value of the principal_id property.</param>
+    ''' <param name="diagram_id">Initial value of the diagram_id property.</param>
+    Public Shared Function Createsysdiagram(ByVal name As String, ByVal principal_id As Global.System.Int32, ByVal diagram_id As Global.System.Int32) As sysdiagram
+        Dim sysdiagram As New sysdiagram()
+        sysdiagram.name = name
+        sysdiagram.principal_id = principal_id
+        sysdiagram.diagram_id = diagram_id
+        Return sysdiagram
+    End Function
+
+#End Region
+#Region "Primitive Properties"
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property name() As String
+        Get
+            Return _name
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("name")
+            _name = StructuralObject.SetValidValue(value, False)
+            ReportPropertyChanged("name")
+        End Set
+    End Property
+    Private _name As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property principal_id() As Global.System.Int32
+        Get
+            Return _principal_id
+        End Get
+        Set(ByVal value As Global.System.Int32)
+            ReportPropertyChanging("principal_id")
+            _principal_id = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("principal_id")
+        End Set
+    End Property
+    Private _principal_id As Global.System.Int32
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property diagram_id() As Global.System.Int32
+        Get
+            Return _diagram_id
+        End Get
+        Set(ByVal value As Global.System.Int32)
+            If (_diagram_id <> value) Then
+                ReportPropertyChanging("diagram_id")
+                _diagram_id = StructuralObject.SetValidValue(value)
+                ReportPropertyChanged("diagram_id")
+            End If
+        End Set
+    End Property
+    Private _diagram_id As Global.System.Int32
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property version() As Global.System.Nullable(Of Integer)
+        Get
+            Return _version
+        End Get
+        Set(ByVal value As Global.System.Nullable(Of Integer))
+            ReportPropertyChanging("version")
+            _version = StructuralObject.SetValidValue(value)
+            ReportPropertyChanged("version")
+        End Set
+    End Property
+    Private _version As Global.System.Nullable(Of Integer)
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property definition() As Byte()
+        Get
+            Return StructuralObject.GetValidValue(_definition)
+        End Get
+        Set(ByVal value As Byte())
+            ReportPropertyChanging("definition")
+            _definition = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("definition")
+        End Set
+    End Property
+    Private _definition As Byte()
+
+#End Region
+End Class
+
+''' <summary>
+''' No Metadata Documentation available.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="SI_DBModel", Name:="User")> _
+<Serializable()> _
+<DataContractAttribute(IsReference:=True)> _
+Public Class User
+    Inherits EntityObject
+#Region "Factory Method"
+
+    ''' <summary>
+    ''' Create a new User object.
+    ''' </summary>
+    ''' <param name="userName">Initial value of the UserName property.</param>
+    Public Shared Function CreateUser(ByVal userName As String) As User
+        Dim user As New User()
+        user.UserName = userName
+        Return user
+    End Function
+
+#End Region
+#Region "Primitive Properties"
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
+    <DataMemberAttribute()> _
+    Public Property UserName() As String
+        Get
+            Return _UserName
+        End Get
+        Set(ByVal value As String)
+            If (_UserName <> value) Then
+                ReportPropertyChanging("UserName")
+                _UserName = StructuralObject.SetValidValue(value, False)
+                ReportPropertyChanged("UserName")
+            End If
+        End Set
+    End Property
+    Private _UserName As String
+
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <DataMemberAttribute()> _
+    Public Property User_Password() As String
+        Get
+            Return _User_Password
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("User_Password")
+            _User_Password = StructuralObject.SetValidValue(value, True)
+            ReportPropertyChanged("User_Password")
+        End Set
+    End Property
+    Private _User_Password As String
 
 #End Region
 End Class
