@@ -104,4 +104,35 @@ Public Class SI_DBEntitiesTests
             Assert.Equal("First", db.Customers.Single(Function(c) c.CustomerNo = "EC9").B_Name)
         End Using
     End Sub
+    <Fact>
+    Public Sub CountSumAnyIncludeAndStringFunctionsAnswer()
+        Using db As New SI_DBEntities()
+            Dim stored = Customer.CreateCustomer("EC5")
+            stored.B_City = "Nagpur"
+            db.AddToCustomers(stored)
+            Dim bill = BillInfo.CreateBillInfo("EB5")
+            bill.Customer = stored
+            db.AddToBillInfoes(bill)
+            Dim order = OrderInfo.CreateOrderInfo("EO5")
+            order.TotalAmount = 640
+            order.Customer = stored
+            db.AddToOrderInfoes(order)
+            Dim tea = Product.CreateProduct("EP5")
+            tea.ProductName = "Tea"
+            db.AddToProducts(tea)
+            Dim tease = Product.CreateProduct("EP6")
+            tease.ProductName = "Tease"
+            db.AddToProducts(tease)
+            db.SaveChanges()
+        End Using
+        Using db As New SI_DBEntities()
+            Assert.Equal(1, db.OrderInfoes.Count(Function(o) o.CustomerNo = "EC5"))
+            Assert.Equal(640, db.OrderInfoes.Where(Function(o) o.CustomerNo = "EC5").Sum(Function(o) o.TotalAmount))
+            Assert.True(db.Customers.Any(Function(c) c.B_City = "Nagpur"))
+            Assert.False(db.Customers.Any(Function(c) c.B_City = "Nowhere"))
+            Dim included = db.Customers.Include("BillInfoes").Where(Function(c) c.CustomerNo = "EC5").ToList().Single()
+            Assert.Equal({"EB5"}, included.BillInfoes.Select(Function(b) b.InvoiceNo).ToArray())
+            Assert.Equal({"EP5"}, db.Products.Where(Function(p) p.ProductCode.StartsWith("EP") AndAlso p.ProductName.Length = 3 AndAlso p.ProductName.IndexOf("e") = 1).Select(Function(p) p.ProductCode).ToArray())
+        End Using
+    End Sub
 End Class

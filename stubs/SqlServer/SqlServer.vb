@@ -49,6 +49,7 @@ Class Session
             attach.Parameters.AddWithValue("$file", databaseFile)
             attach.ExecuteNonQuery()
         End Using
+        TSql.AddFunctions(db)
         Return db
     End Function
 
@@ -271,7 +272,7 @@ Class Session
                     Next
                     Using reader = command.ExecuteReader()
                         If reader.FieldCount > 0 Then
-                            Dim count = WriteRows(w, reader)
+                            Dim count = WriteRows(w, reader, statements(i))
                             w.Write(Done(more Or &H10, &HC1, count))
                         ElseIf reader.RecordsAffected >= 0 Then
                             w.Write(Done(more Or &H10, TSql.CommandCode(statements(i)), reader.RecordsAffected))
@@ -306,25 +307,31 @@ Class Session
         Return token.ToArray()
     End Function
 
-    ' Column types come from the declared types: integers as INTN 4, floats as FLTN 8, blobs as VARBINARY, else NVARCHAR.
-    Private Shared Function WriteRows(ByVal w As BinaryWriter, ByVal reader As SqliteDataReader) As Integer
+    ' Column types come from the declared types, or for an expression from the type of its first value that is not
+    ' null: integers as INTN 4, floats as FLTN 8, blobs as VARBINARY, else NVARCHAR; a cast to bit goes out as BITN.
+    Private Shared Function WriteRows(ByVal w As BinaryWriter, ByVal reader As SqliteDataReader, ByVal statement As String) As Integer
         Dim rows As New List(Of Object())
+        Dim typeNames(reader.FieldCount - 1) As String
         While reader.Read()
             Dim values(reader.FieldCount - 1) As Object
             reader.GetValues(values)
             rows.Add(values)
+            For i = 0 To values.Length - 1
+                If typeNames(i) Is Nothing AndAlso values(i) IsNot DBNull.Value Then typeNames(i) = reader.GetDataTypeName(i)
+            Next
         End While
         Dim kinds(reader.FieldCount - 1) As Byte
         w.Write(CByte(&H81))
         w.Write(CUShort(reader.FieldCount))
         For i = 0 To reader.FieldCount - 1
-            Dim declared = reader.GetDataTypeName(i).ToUpperInvariant()
-            If declared = "" AndAlso rows.Count > 0 Then declared = If(TypeOf rows(0)(i) Is Long, "INT", If(TypeOf rows(0)(i) Is Double, "FLOAT", ""))
+            Dim declared = If(typeNames(i), reader.GetDataTypeName(i)).ToUpperInvariant()
             kinds(i) = If(declared.Contains("INT"), &H26, If(declared.Contains("FLOA") OrElse declared.Contains("REAL") OrElse declared.Contains("DOUB"), &H6D, If(declared.Contains("BIN") OrElse declared.Contains("BLOB"), &HA5, &HE7)))
+            If TSql.CastsToBit(statement, reader.GetName(i)) Then kinds(i) = &H68
             w.Write(0)
             w.Write(CUShort(1))
             w.Write(kinds(i))
             Select Case kinds(i)
+                Case &H68 : w.Write(CByte(1))
                 Case &H26 : w.Write(CByte(4))
                 Case &H6D : w.Write(CByte(8))
                 Case &HA5 : w.Write(CUShort(8000))
@@ -339,9 +346,12 @@ Class Session
             For i = 0 To values.Length - 1
                 Dim value = values(i)
                 Select Case kinds(i)
-                    Case &H26, &H6D
+                    Case &H26, &H6D, &H68
                         If value Is DBNull.Value Then
                             w.Write(CByte(0))
+                        ElseIf kinds(i) = &H68 Then
+                            w.Write(CByte(1))
+                            w.Write(CByte(If(Convert.ToInt64(value) <> 0, 1, 0)))
                         ElseIf kinds(i) = &H26 Then
                             w.Write(CByte(4))
                             w.Write(Convert.ToInt32(value))
@@ -366,8 +376,18 @@ End Class
 
 ' The one place where the T-SQL that the jobs send is turned into SQLite's: a batch is split into statements at
 ' semicolons, N'...' literals lose their N, INSERT and DELETE get their optional INTO and FROM, and a leading
-' SELECT TOP (n) becomes a LIMIT.
+' SELECT TOP (n) becomes a LIMIT. LEN and CHARINDEX are added to SQLite as functions.
 Module TSql
+
+    Sub AddFunctions(ByVal db As SqliteConnection)
+        db.CreateFunction(Of String, Integer?)("LEN", Function(text) If(text Is Nothing, Nothing, CType(text.TrimEnd(" "c).Length, Integer?)))
+        db.CreateFunction(Of String, String, Integer?)("CHARINDEX", Function(find, text) If(find Is Nothing OrElse text Is Nothing, Nothing, CType(text.IndexOf(find, StringComparison.Ordinal) + 1, Integer?)))
+    End Sub
+
+    ' A result column that the statement casts to bit, as in Entity Framework's CASE ... THEN cast(1 as bit) ... END AS [C1].
+    Function CastsToBit(ByVal statement As String, ByVal column As String) As Boolean
+        Return RegularExpressions.Regex.IsMatch(statement, "\bAS\s+BIT\s*\)\s*(END\s*)?AS\s+\[?" & RegularExpressions.Regex.Escape(column) & "\]?(?!\w)", RegularExpressions.RegexOptions.IgnoreCase)
+    End Function
 
     Function Translate(ByVal sql As String) As List(Of String)
         Dim statements As New List(Of String)
