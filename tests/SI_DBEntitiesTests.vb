@@ -130,7 +130,7 @@ Public Class SI_DBEntitiesTests
             Assert.Equal(640, db.OrderInfoes.Where(Function(o) o.CustomerNo = "EC5").Sum(Function(o) o.TotalAmount))
             Assert.True(db.Customers.Any(Function(c) c.B_City = "Nagpur"))
             Assert.False(db.Customers.Any(Function(c) c.B_City = "Nowhere"))
-            Dim included = db.Customers.Include("BillInfoes").Where(Function(c) c.CustomerNo = "EC5").ToList().Single()
+            Dim included = db.Customers.Include("BillInfoes").First(Function(c) c.CustomerNo = "EC5")
             Assert.Equal({"EB5"}, included.BillInfoes.Select(Function(b) b.InvoiceNo).ToArray())
             Assert.Equal({"EP5"}, db.Products.Where(Function(p) p.ProductCode.StartsWith("EP") AndAlso p.ProductName.Length = 3 AndAlso p.ProductName.IndexOf("e") = 1).Select(Function(p) p.ProductCode).ToArray())
         End Using

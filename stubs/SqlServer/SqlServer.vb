@@ -375,8 +375,9 @@ Class Session
 End Class
 
 ' The one place where the T-SQL that the jobs send is turned into SQLite's: a batch is split into statements at
-' semicolons, N'...' literals lose their N, INSERT and DELETE get their optional INTO and FROM, and a leading
-' SELECT TOP (n) becomes a LIMIT. LEN and CHARINDEX are added to SQLite as functions.
+' semicolons, N'...' literals lose their N, INSERT and DELETE get their optional INTO and FROM, and every
+' SELECT TOP (n), also one in a subquery, becomes a LIMIT n at the end of its own SELECT. LEN and CHARINDEX are
+' added to SQLite as functions.
 Module TSql
 
     Sub AddFunctions(ByVal db As SqliteConnection)
@@ -428,8 +429,28 @@ Module TSql
         If statement.Trim() = "" Then Return
         statement = RegularExpressions.Regex.Replace(statement, "^\s*INSERT\s+(?!INTO\b)", "INSERT INTO ", RegularExpressions.RegexOptions.IgnoreCase)
         statement = RegularExpressions.Regex.Replace(statement, "^\s*DELETE\s+(?!FROM\b)", "DELETE FROM ", RegularExpressions.RegexOptions.IgnoreCase)
-        Dim top = RegularExpressions.Regex.Match(statement, "^\s*SELECT\s+TOP\s*\(\s*(\d+)\s*\)", RegularExpressions.RegexOptions.IgnoreCase)
-        If top.Success Then statement = "SELECT " & statement.Substring(top.Length) & " LIMIT " & top.Groups(1).Value
+        ' The last SELECT TOP (n) first, so the places of those before it stay as they were found.
+        Dim tops = RegularExpressions.Regex.Matches(statement, "\bSELECT\s+TOP\s*\(\s*(\d+)\s*\)", RegularExpressions.RegexOptions.IgnoreCase)
+        For t = tops.Count - 1 To 0 Step -1
+            Dim top = tops(t)
+            Dim depth = 0
+            Dim j = top.Index + top.Length
+            While j < statement.Length
+                Dim c = statement(j)
+                If c = "'"c OrElse c = "["c Then
+                    j = statement.IndexOf(If(c = "'"c, "'"c, "]"c), j + 1)
+                    If j < 0 Then j = statement.Length
+                ElseIf c = "("c Then
+                    depth += 1
+                ElseIf c = ")"c Then
+                    depth -= 1
+                    If depth < 0 Then Exit While
+                End If
+                j += 1
+            End While
+            statement = statement.Substring(0, top.Index) & "SELECT " & statement.Substring(top.Index + top.Length, j - top.Index - top.Length) &
+                " LIMIT " & top.Groups(1).Value & statement.Substring(j)
+        Next
         statements.Add(statement)
     End Sub
 
