@@ -55,6 +55,11 @@ Public Class SI_DBDataSet1Tests
         order.SetTaxPercentageNull()
         Assert.True(order.IsTaxPercentageNull())
         Assert.Throws(Of StrongTypingException)(Function() order.TaxPercentage)
+        Dim vendor = ds.Vendor.AddVendorRow("V1", "Agro", "2 Lane", "Dock", "Pune", "MH", "411002", "020-3", "agro@mail", "98-2", "020-4", "bulk")
+        vendor.SetEmailNull()
+        vendor.SetNotesNull()
+        Assert.Equal({True, False, False, True}, {vendor.IsEmailNull(), vendor.IsMobileNoNull(), vendor.IsFaxNoNull(), vendor.IsNotesNull()})
+        Assert.Throws(Of StrongTypingException)(Function() vendor.Notes)
         ds.Product.AddProductRow("P1", "Salt", "Spice", "1kg", 12.0)
         Assert.Throws(Of ConstraintException)(Sub() ds.EnforceConstraints = True)
         Dim checkedStore As New SI_DBDataSet1() With {.EnforceConstraints = True}
